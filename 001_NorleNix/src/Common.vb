@@ -75,6 +75,7 @@ Public Class Common
     Public Shared fr As New Form()
 
     Public Shared ComCmd As Common.Cmd
+    Public Shared RemoteContorlFlag As Byte
     Public Shared ComStyle As Byte
 
     Public Shared Tmr_Rxd_Flag As Boolean
@@ -104,7 +105,8 @@ Public Class Common
     Public Shared Com_ErrShow As Boolean = True
     Public Shared ComDataShow_Err As Boolean = True
     Public Shared InDataShow() As UInt16
-    Public Shared RealTimeByteData() As Byte
+    Public Shared RealTimeByteData(15) As UInt16
+    Public Shared RealTimeData(63) As UInt16
     Public Shared ModAddrShow As Byte
     Public Shared CurrentDiffName As String
     Public Shared ContrConfigName As String
@@ -130,6 +132,7 @@ Public Class Common
         简体中文 = 0
         英文 = 1
         繁体中文 = 2
+        Turkey = 3
     End Enum
     Public Enum _ComType
         None = 0
@@ -238,7 +241,7 @@ Public Class Common
             Mod_HTTP.ReadConfig_OK_Flag = False
         End If
         userPagePic = Nothing
-        ModDefine.isLoadPicture = False
+        isLoadPicture = False
 
     End Sub
 

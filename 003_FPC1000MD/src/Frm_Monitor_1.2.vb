@@ -25,7 +25,7 @@ Partial Public Class Frm_Monitor_1
         ' The alarm group captions are set here rather than in Linguister, so a call to Linguister
         ' alone leaves them unchanged. Any Language value other than Chinese gets the English
         ' text.
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             GroupBox13.Text = "报警"
             Label43.Text = "故障"
             Label46.Text = "警告"
@@ -49,7 +49,7 @@ Partial Public Class Frm_Monitor_1
     ''' language.
     ''' </summary>
     Private Sub Linguister()
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             GroupBox1.Text = "传感器信息"
             Label41.Text = "可编程传感器1"
             Label4.Text = "可编程传感器2"

@@ -142,7 +142,7 @@ Partial Public Class Frm_Monitor_1
             Label35.Text = CU16toUInt32(RealTimeData(54), RealTimeData(53))
             'RUN
             If BitState(RealTimeByteData(6), 0) Then
-                If Language = Common._Language.CH Then
+                If Language = Common._Language.简体中文 Then
 
                     Label45.Text = "运行"
                 Else
@@ -155,7 +155,7 @@ Partial Public Class Frm_Monitor_1
 
                 Label48.Visible = True
             Else
-                If Language = Common._Language.CH Then
+                If Language = Common._Language.简体中文 Then
                     Label45.Text = "停机"
                 Else
                     Label45.Text = "Stop"

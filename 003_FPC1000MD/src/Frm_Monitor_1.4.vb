@@ -162,7 +162,7 @@ Partial Public Class Frm_Monitor_1
     ''' Chinese selects UseStr_C, and languages other than Chinese and Turkey fall back to UseStr_E.
     ''' </summary>
     Private Function GetStr(ByVal _UseStr As UseStr) As String
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             Return UseStr_C(_UseStr)
         ElseIf Language = _Language.Turkey Then
             Return Nothing
@@ -239,6 +239,31 @@ Partial Public Class Frm_Monitor_1
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Shows the switch of one input: bit Bit of RealTimeByteData(Word).
+    ''' </summary>
+    Private Sub SetInput(ByVal Word As Integer, ByVal Bit As Integer, ByVal Pic As PictureBox)
+        If BitState(RealTimeByteData(Word), Bit) Then
+            Pic.Image = My.Resources.开关_合
+        Else
+            Pic.Image = My.Resources.开关_断
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the LED of one output: bit Bit of RealTimeByteData(Word). OutFunction and OutType are
+    ''' the output's configuration: a used output (function not 0) of type 1 is normally closed,
+    ''' so it is active while its bit is clear. With both 0 only the bit decides. Flag False keeps
+    ''' the LED unlit.
+    ''' </summary>
+    Private Sub SetLedOutPut(ByVal OutFunction As UInt16, ByVal OutType As UInt16, ByVal Word As Integer, ByVal Bit As Integer, ByVal Pic As PictureBox, ByVal Flag As Boolean)
+        If Flag And (BitState(RealTimeByteData(Word), Bit) Xor (OutFunction <> 0 And OutType = 1)) Then
+            Pic.Image = My.Resources.Green_light
+        Else
+            Pic.Image = My.Resources.Green_Ulight
+        End If
     End Sub
 
     ''' <summary>
