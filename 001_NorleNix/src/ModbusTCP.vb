@@ -6,7 +6,7 @@ Public Class ModbusTCP
     Private Client As Net.Sockets.TcpClient
     Private Stream As Net.Sockets.NetworkStream
     Private TransactionID As UInt16
-    Public Timeout As Integer = 1000
+    Private Const Timeout As Integer = 1000                 'ms
 
     ''' <summary>
     ''' Address is "host" or "host:port"; the port is 502 unless given.

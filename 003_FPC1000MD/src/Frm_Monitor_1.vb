@@ -185,7 +185,7 @@ Partial Public Class Frm_Monitor_1
         End Try
     End Sub
 
-    'Windows 窗体设计器所必需的
+    '注意: 以下过程是 Windows 窗体设计器所必需的
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
