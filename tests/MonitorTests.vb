@@ -70,10 +70,34 @@ Public Class MonitorTests
     End Sub
 
     <Fact>
+    Public Sub AnAlarmHeaderStopsFlashingWhenItsAlarmsClearOrTheLinksAreLost()
+        Using P As New Program()
+            Array.Clear(Common.RealTimeByteData, 0, Common.RealTimeByteData.Length)
+            Common.RealTimeByteData(1) = 2
+            Common.RealTimeByteData(3) = 4096
+            Common.MainConnContrType = "FPC1000M"
+            Common.ComData_Err = False
+            P.WaitFor(Function() P.Control("Label46").BackColor = Color.Yellow)
+            Common.RealTimeByteData(1) = 0
+            P.WaitFor(Function() P.Text("Label46") = "警告(0)")
+            Assert.Equal(Color.White, P.Control("Label46").BackColor)
+            P.WaitFor(Function() P.Control("Label43").BackColor = Color.Red)
+            Common.ComData_Err = True
+            P.WaitFor(Function() P.Text("Label43") = "故障")
+            Assert.Equal(Color.White, P.Control("Label43").BackColor)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ALostLinkTurnsTheMonitorToPlaceholdersUntilTheDeviceIsBack()
         Using P As New Program()
             Common.MainIP = P.Device("200 91", "201 12")
-            P.WaitFor(Function() P.Text("Label15") = "V1.2(M)")
+            Common.ShowIP = P.Device("200 90", "61 253")
+            P.WaitFor(Function() P.Text("Label52") = "25.3℃,77.5°F")
+            P.Stubs(1).Stop()
+            P.WaitFor(Function() P.Text("Label118") = "XX-XX-XX")
+            Assert.Equal("---", P.Text("Label52"))
+            Assert.Equal("V1.2(M)", P.Text("Label15"))
             P.Stubs(0).Stop()
             P.WaitFor(Function() P.Text("Label15") = "---")
             Assert.Equal("---", P.Text("Label15"))

@@ -13,6 +13,8 @@ Public Class Program
     Public Sub New()
         Common.ComData_Err = True
         Common.ComDataShow_Err = True
+        Common.MainConnContrType = ""
+        Common.ShowConnContrType = ""
         Common.ComCmd.RemoteControl = 0
         Main.Show()
     End Sub

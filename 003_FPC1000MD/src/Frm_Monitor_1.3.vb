@@ -40,9 +40,12 @@ Partial Public Class Frm_Monitor_1
             Label120.Text = "XX:XX:XX"
             ListBox1.Items.Clear()
             ListBox4.Items.Clear()
-            ' The headers are reset without a count. The live path always appends one, even "(0)".
+            ' The headers are reset without a count and stop flashing. The live path always
+            ' appends one, even "(0)".
             Label46.Text = GetStr(UseStr.警告报警)
             Label43.Text = GetStr(UseStr.故障报警)
+            Label46.BackColor = Color.White
+            Label43.BackColor = Color.White
 
 
             ' The panel is disabled before Linguister runs, so the localized texts are restored
@@ -97,6 +100,11 @@ Partial Public Class Frm_Monitor_1
                     ' zero, unlike the pressure conversions, which use the raw word as is.
                     Label52.Text = Format(Cint16(RealTimeData(61)) / 10.0, "0.0") & "℃," & Format(32 + Cint16(RealTimeData(61)) / 10.0 * 1.8, "0.0") & "°F"
                 End If
+            Else
+                ' Without an FPC1000D they have no source, as when none was ever connected.
+                Label9.Text = "---"
+                Label10.Text = "---"
+                Label52.Text = "---"
             End If
 
             ' A zero countdown hides the seconds label. Any non-zero value shows it with the raw
@@ -300,8 +308,7 @@ Partial Public Class Frm_Monitor_1
             If ListBox4.Items.Count > 0 Then
                 Label46.Text = GetStr(UseStr.警告报警) & "(" & ListBox4.Items.Count & ")"
                 ' Each tick with warnings swaps between yellow and white, so the label flashes at
-                ' the timer interval. When the count drops to zero, BackColor is left as the last
-                ' tick set it.
+                ' the timer interval. When the count drops to zero, it stays white.
                 If Label46.BackColor <> Color.Yellow Then
                     Label46.BackColor = Color.Yellow
                 Else
@@ -309,6 +316,7 @@ Partial Public Class Frm_Monitor_1
                 End If
             Else
                 Label46.Text = GetStr(UseStr.警告报警) & "(0)"
+                Label46.BackColor = Color.White
             End If
             ' The same list is cleared and reused for faults, which are checked against ListBox1
             ' instead of ListBox4.
@@ -420,8 +428,8 @@ Partial Public Class Frm_Monitor_1
             End If
             If ListBox1.Items.Count > 0 Then
                 Label43.Text = GetStr(UseStr.故障报警) & "(" & ListBox1.Items.Count & ")"
-                ' Faults flash red and white the same way as warnings, and the color is likewise
-                ' left unchanged at zero faults.
+                ' Faults flash red and white the same way as warnings, and likewise stay white at
+                ' zero faults.
                 If Label43.BackColor <> Color.Red Then
                     Label43.BackColor = Color.Red
                 Else
@@ -429,6 +437,7 @@ Partial Public Class Frm_Monitor_1
                 End If
             Else
                 Label43.Text = GetStr(UseStr.故障报警) & "(0)"
+                Label43.BackColor = Color.White
             End If
             ' The clock, versions, sensors and I/O refresh only when the main controller is an
             ' FPC1000M, or the shown one is an FPC1000D with bit 3 of word 2 clear; that is the

@@ -539,6 +539,7 @@ Partial Public Class Frm_Monitor_1
         '
         Me.Label46.Location = New System.Drawing.Point(152, 20)
         Me.Label46.Name = "Label46"
+        Me.Label46.BackColor = System.Drawing.Color.White
         Me.Label46.Size = New System.Drawing.Size(140, 20)
         '
         'ListBox4
@@ -551,6 +552,7 @@ Partial Public Class Frm_Monitor_1
         '
         Me.Label43.Location = New System.Drawing.Point(8, 20)
         Me.Label43.Name = "Label43"
+        Me.Label43.BackColor = System.Drawing.Color.White
         Me.Label43.Size = New System.Drawing.Size(135, 20)
         '
         'GroupBox9
