@@ -48,10 +48,10 @@ Partial Public Class Frm_Monitor_1
             Label43.BackColor = Color.White
 
 
-            ' The panel is disabled before Linguister runs, so the localized texts are restored
+            ' The panel is disabled before ApplyLanguage runs, so the localized texts are restored
             ' over a non-interactive panel.
             Panel2.Enabled = False
-            Linguister()
+            ApplyLanguage()
             PictureBox14.Image = My.Resources.Green_Ulight
             PictureBox15.Image = My.Resources.Green_Ulight
             PictureBox16.Image = My.Resources.Green_Ulight
@@ -442,7 +442,7 @@ Partial Public Class Frm_Monitor_1
             ' The clock, versions, sensors and I/O refresh only when the main controller is an
             ' FPC1000M, or the shown one is an FPC1000D with bit 3 of word 2 clear; that is the
             ' same bit listed as the CAN communication warning. Otherwise Panel2 is disabled and
-            ' Linguister runs, while the status, timer and alarm lists above still refresh.
+            ' ApplyLanguage runs, while the status, timer and alarm lists above still refresh.
             If MainConnContrType = "FPC1000M" Or (ShowConnContrType = "FPC1000D" And Not BitState(RealTimeByteData(2), 3)) Then
 
                 If ShowConnContrType = "FPC1000D" Then
@@ -605,7 +605,7 @@ Partial Public Class Frm_Monitor_1
                 SetLedOutPut(BigConfig_3200.ConfigList(11).ModValue, BigConfig_3200.ConfigList(10).ModValue, 6, 15, PictureBox18, True)
             Else
                 Panel2.Enabled = False
-                Linguister()
+                ApplyLanguage()
 
             End If
         End If

@@ -20,11 +20,11 @@ Partial Public Class Frm_Monitor_1
     ''' chosen language by the time live polling starts.
     ''' </summary>
     Private Sub Frm_Monitor_1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Linguister()
+        ApplyLanguage()
 
-        ' The alarm group captions are set here rather than in Linguister, so a call to Linguister
-        ' alone leaves them unchanged. Any Language value other than Chinese gets the English
-        ' text.
+        ' The alarm group captions are set here rather than in ApplyLanguage, so a call to
+        ' ApplyLanguage alone leaves them unchanged. Any Language value other than Chinese gets
+        ' the English text.
         If Language = _Language.简体中文 Then
             GroupBox13.Text = "报警"
             Label43.Text = "故障"
@@ -48,7 +48,7 @@ Partial Public Class Frm_Monitor_1
     ''' controls, because a control assigned in only one branch keeps its designer text in the other
     ''' language.
     ''' </summary>
-    Private Sub Linguister()
+    Private Sub ApplyLanguage()
         If Language = _Language.简体中文 Then
             GroupBox1.Text = "传感器信息"
             Label41.Text = "可编程传感器1"
