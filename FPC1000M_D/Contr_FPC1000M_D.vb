@@ -44,7 +44,7 @@ Public Class Contr_FPC1000M_D
             End If
             If SendCommand And ComCmd.RemoteControl <> 0 Then
                 Dim Command As Byte = ComCmd.RemoteControl
-                Client.WriteSingleCoil(Addr, Command, RemoteContorlFlag = 1)
+                Client.WriteSingleCoil(Addr, Command, RemoteControlFlag = 1)
                 ' A button pressed during the write leaves its own command pending.
                 If ComCmd.RemoteControl = Command Then ComCmd.RemoteControl = 0
             End If

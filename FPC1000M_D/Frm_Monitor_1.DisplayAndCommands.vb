@@ -129,7 +129,7 @@ Partial Public Class Frm_Monitor_1
         环境温度高警告
         环境温度低警告
     End Enum
-    Public Sub getPepeValue()
+    Public Sub getPipeValue()
         If (RealTimeData(RealTime.压力单位) = 3) Then
             ' The raw values 32767 and 32766 show placeholder marks in all three units instead of
             ' a conversion.
@@ -268,25 +268,25 @@ Partial Public Class Frm_Monitor_1
 
     ''' <summary>
     ''' Each button sets its own command code in ComCmd.RemoteControl. All buttons except 27 and 29
-    ''' also set RemoteContorlFlag to 1.
+    ''' also set RemoteControlFlag to 1.
     ''' </summary>
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
-        RemoteContorlFlag = 1
+        RemoteControlFlag = 1
         ComCmd.RemoteControl = 1
     End Sub
 
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
-        RemoteContorlFlag = 1
+        RemoteControlFlag = 1
         ComCmd.RemoteControl = 2
     End Sub
 
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
-        RemoteContorlFlag = 1
+        RemoteControlFlag = 1
         ComCmd.RemoteControl = 3
     End Sub
 
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
-        RemoteContorlFlag = 1
+        RemoteControlFlag = 1
         ComCmd.RemoteControl = 5
     End Sub
 
@@ -294,30 +294,30 @@ Partial Public Class Frm_Monitor_1
         ' When bit 12 of the internal PLC output is set, the flag is 0 for command 6. Button29
         ' uses the opposite sense for command 8.
         If BitState(RealTimeByteData(RealByteTime.内部PLC输出), 12) Then
-            RemoteContorlFlag = 0
+            RemoteControlFlag = 0
         Else
-            RemoteContorlFlag = 1
+            RemoteControlFlag = 1
         End If
         ComCmd.RemoteControl = 6
     End Sub
 
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
-        RemoteContorlFlag = 1
+        RemoteControlFlag = 1
         ComCmd.RemoteControl = 7
     End Sub
 
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         ' This sense is opposite to Button27: bit 12 set gives flag 1 here.
         If BitState(RealTimeByteData(RealByteTime.内部PLC输出), 12) Then
-            RemoteContorlFlag = 1
+            RemoteControlFlag = 1
         Else
-            RemoteContorlFlag = 0
+            RemoteControlFlag = 0
         End If
         ComCmd.RemoteControl = 8
     End Sub
 
     Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
-        RemoteContorlFlag = 1
+        RemoteControlFlag = 1
         ComCmd.RemoteControl = 9
     End Sub
 

@@ -478,7 +478,7 @@ Partial Public Class Frm_Monitor_1
 
                 If MainConnContrType = "FPC1000M" Then
                     ' ModValue 0 to 3 picks which of the four sensor blocks feeds the pipe
-                    ' pressure. Values 4 and 5 read it through getPepeValue only on an FPC1000D,
+                    ' pressure. Values 4 and 5 read it through getPipeValue only on an FPC1000D,
                     ' and otherwise show "---". Any other value leaves Label50 untouched from the
                     ' previous tick.
                     If BigConfig_3764.ConfigList(0).ModValue = 0 Then
@@ -491,13 +491,13 @@ Partial Public Class Frm_Monitor_1
                         ReadConfigSensorPipe(BigConfig_3632, 0, 1, Mod_Enum_FPC1000M_D.JianKong.JianKong10, Label49, Label50, 20)
                     ElseIf BigConfig_3764.ConfigList(0).ModValue = 4 Then
                         If ShowConnContrType = "FPC1000D" Then
-                            getPepeValue()
+                            getPipeValue()
                         Else
                             Label50.Text = "---"
                         End If
                     ElseIf BigConfig_3764.ConfigList(0).ModValue = 5 Then
                         If ShowConnContrType = "FPC1000D" Then
-                            getPepeValue()
+                            getPipeValue()
                         Else
                             Label50.Text = "---"
                         End If

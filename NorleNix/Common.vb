@@ -26,7 +26,7 @@ Public Class Common
     Public Shared TCPCloudClient As TCPClient
     Public Shared Frm_MDI As Form
 
-    Public Shared TopLable As Label
+    Public Shared TopLabel As Label
     Public Shared ProgressBar As ToolStripProgressBar
     Public Shared ProgressBarFont As ToolStripProgressBar
     Public Shared ToolStripStatusLabel4 As ToolStripStatusLabel
@@ -75,7 +75,7 @@ Public Class Common
     Public Shared fr As New Form()
 
     Public Shared ComCmd As Common.Cmd
-    Public Shared RemoteContorlFlag As Byte
+    Public Shared RemoteControlFlag As Byte
     Public Shared ComStyle As Byte
 
     Public Shared Tmr_Rxd_Flag As Boolean

@@ -17,7 +17,7 @@ Public Class LanguageHelper
             ' "$this" is the designer's resource key for the form itself.
             res.ApplyResources(frm, "$this")
 
-            ApplyResouce(frm, res)
+            ApplyResource(frm, res)
 
             Return True
 
@@ -30,7 +30,7 @@ Public Class LanguageHelper
     ''' <summary>
     ''' 获取指定Form对象中的全部控件(递归)，并给该控件设置资源
     ''' </summary>
-    Private Shared Sub ApplyResouce(ByVal control As Control, ByVal res As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal control As Control, ByVal res As ComponentResourceManager)
 
         '递归
         For Each ctl As Control In control.Controls
@@ -39,12 +39,12 @@ Public Class LanguageHelper
             res.ApplyResources(ctl, ctl.Name)
 
             '递归
-            ApplyResouce(ctl, res)
+            ApplyResource(ctl, res)
 
             ' ToolStrip items are not in Controls, so strips, including MenuStrip and StatusStrip,
             ' also get their items translated here.
             If ctl.GetType Is GetType(ToolStrip) Or ctl.GetType.IsSubclassOf(GetType(ToolStrip)) Then
-                ApplyResouce(CType(ctl, ToolStrip), res)
+                ApplyResource(CType(ctl, ToolStrip), res)
 
             End If
         Next
@@ -53,10 +53,10 @@ Public Class LanguageHelper
     ''' <summary>
     ''' 给ToolStrip中的item设置相应的资源
     ''' </summary>
-    Private Shared Sub ApplyResouce(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
         If toolstrip.Items.Count > 0 Then
             For Each item As ToolStripItem In toolstrip.Items
-                ApplyResouce(item, resources)
+                ApplyResource(item, resources)
             Next
         End If
 
@@ -65,7 +65,7 @@ Public Class LanguageHelper
     ''' <summary>
     ''' 给ToolStrip中的item设置相应的资源
     ''' </summary>
-    Private Shared Sub ApplyResouce(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
         resources.ApplyResources(item, item.Name)
 
         ' Drop-down items such as menu items hold nested DropDownItems, which are translated
@@ -75,7 +75,7 @@ Public Class LanguageHelper
 
             If dropDownItem.DropDownItems.Count > 0 Then
                 For Each subItem As ToolStripItem In dropDownItem.DropDownItems
-                    ApplyResouce(subItem, resources)
+                    ApplyResource(subItem, resources)
                 Next
             End If
 
