@@ -139,10 +139,9 @@ Partial Public Class Frm_Monitor_1
                 Label50.Text = "####MPa,####bar,####psi"
             Else
                 ' With unit code 3 the raw value is bar. A raw value of 25 shows
-                ' "2.5MPa,25bar,362.575psi". CUInt throws OverflowException for a negative raw
-                ' value.
+                ' "2.5MPa,25bar,362.575psi".
                 Label50.Text = Format(RealTimeData(RealTime.EIP) / 10.0, "0.0") & "MPa," &
-                CUInt(RealTimeData(RealTime.EIP)) & "bar," & (RealTimeData(RealTime.EIP) * 14.503) & "psi"
+                RealTimeData(RealTime.EIP) & "bar," & (RealTimeData(RealTime.EIP) * 14.503) & "psi"
             End If
         Else
             If (RealTimeData(RealTime.EIP) = 32767) Then
@@ -152,7 +151,7 @@ Partial Public Class Frm_Monitor_1
             Else
                 ' In any other unit the raw value is kPa. A raw value of 1000 shows
                 ' "1000kPa,10.00bar,145.00psi".
-                Label50.Text = CUInt(RealTimeData(RealTime.EIP)) & "kPa," &
+                Label50.Text = RealTimeData(RealTime.EIP) & "kPa," &
                 Format(RealTimeData(RealTime.EIP) / 100.0, "0.00") & "bar," & Format(RealTimeData(RealTime.EIP) * 0.145, "0.00") & "psi"
             End If
         End If
@@ -194,7 +193,7 @@ Partial Public Class Frm_Monitor_1
                 ElseIf RealTimeData(SensorValue) = 32766 Then
                     LblV.Text = "####MPa,####bar,####psi"
                 Else
-                    LblV.Text = Format(RealTimeData(SensorValue) / 10.0, "0.0") & "MPa," & CUInt(RealTimeData(SensorValue)) & "bar," & (RealTimeData(SensorValue) * 14.503) & "psi"
+                    LblV.Text = Format(RealTimeData(SensorValue) / 10.0, "0.0") & "MPa," & RealTimeData(SensorValue) & "bar," & (RealTimeData(SensorValue) * 14.503) & "psi"
                 End If
             Else
                 If RealTimeData(SensorValue) = 32767 Then
@@ -202,7 +201,7 @@ Partial Public Class Frm_Monitor_1
                 ElseIf RealTimeData(SensorValue) = 32766 Then
                     LblV.Text = "####kPa,####bar,####psi"
                 Else
-                    LblV.Text = CUInt(RealTimeData(SensorValue)) & "kPa," & Format(RealTimeData(SensorValue) / 100.0, "0.00") & "bar," & Format(RealTimeData(SensorValue) * 0.145, "0.00") & "psi"
+                    LblV.Text = RealTimeData(SensorValue) & "kPa," & Format(RealTimeData(SensorValue) / 100.0, "0.00") & "bar," & Format(RealTimeData(SensorValue) * 0.145, "0.00") & "psi"
                 End If
             End If
 
@@ -227,7 +226,7 @@ Partial Public Class Frm_Monitor_1
             ElseIf RealTimeData(SensorValue) = 32766 Then
                 LblV.Text = "####MPa,####bar,####psi"
             Else
-                LblV.Text = Format(RealTimeData(SensorValue) / 10.0, "0.0") & "MPa," & CUInt(RealTimeData(SensorValue)) & "bar," & (RealTimeData(SensorValue) * 14.503) & "psi"
+                LblV.Text = Format(RealTimeData(SensorValue) / 10.0, "0.0") & "MPa," & RealTimeData(SensorValue) & "bar," & (RealTimeData(SensorValue) * 14.503) & "psi"
             End If
         Else
             If RealTimeData(SensorValue) = 32767 Then
@@ -235,7 +234,7 @@ Partial Public Class Frm_Monitor_1
             ElseIf RealTimeData(SensorValue) = 32766 Then
                 LblV.Text = "####kPa,####bar,####psi"
             Else
-                LblV.Text = CUInt(RealTimeData(SensorValue)) & "kPa," & Format(RealTimeData(SensorValue) / 100.0, "0.00") & "bar," & Format(RealTimeData(SensorValue) * 0.145, "0.00") & "psi"
+                LblV.Text = RealTimeData(SensorValue) & "kPa," & Format(RealTimeData(SensorValue) / 100.0, "0.00") & "bar," & Format(RealTimeData(SensorValue) * 0.145, "0.00") & "psi"
             End If
         End If
 

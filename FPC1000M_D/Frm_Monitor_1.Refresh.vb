@@ -508,27 +508,27 @@ Partial Public Class Frm_Monitor_1
                         ' Mode 3 treats the raw value as tenths of MPa, so bar equals the raw
                         ' number. For example, 25 gives "2.5MPa,25bar,362.575psi"; psi is not
                         ' formatted, so it can show several decimals.
-                        If RealTimeData(60) = 3 Then
+                        If RealTimeData(RealTime.压力单位) = 3 Then
                             ' These two raw values are not scaled. They are shown as the "++++"
                             ' and "####" markers in every unit.
-                            If RealTimeData(10) = &H7FFF Then
+                            If RealTimeData(RealTime.EIP) = &H7FFF Then
                                 Label50.Text = "++++MPa,++++bar,++++psi"
-                            ElseIf RealTimeData(10) = &H7FFE Then
+                            ElseIf RealTimeData(RealTime.EIP) = &H7FFE Then
                                 Label50.Text = "####MPa,####bar,####psi"
                             Else
-                                Label50.Text = Format(RealTimeData(10) / 10.0, "0.0") & "MPa," & RealTimeData(10) & "bar," & RealTimeData(10) * 14.503 & "psi"
+                                Label50.Text = Format(RealTimeData(RealTime.EIP) / 10.0, "0.0") & "MPa," & RealTimeData(RealTime.EIP) & "bar," & RealTimeData(RealTime.EIP) * 14.503 & "psi"
                             End If
 
                         Else
 
-                            If RealTimeData(10) = &H7FFF Then
+                            If RealTimeData(RealTime.EIP) = &H7FFF Then
                                 Label50.Text = "++++kPa,++++bar,++++psi"
-                            ElseIf RealTimeData(10) = &H7FFE Then
+                            ElseIf RealTimeData(RealTime.EIP) = &H7FFE Then
                                 Label50.Text = "####kPa,####bar,####psi"
                             Else
                                 ' Other modes treat the raw value as kPa. For example, 350 gives
                                 ' "350kPa,3.50bar,50.75psi".
-                                Label50.Text = RealTimeData(10) & "kPa," & Format(RealTimeData(10) / 100.0, "0.00") & "bar," & Format(RealTimeData(10) * 0.145, "0.00") & "psi"
+                                Label50.Text = RealTimeData(RealTime.EIP) & "kPa," & Format(RealTimeData(RealTime.EIP) / 100.0, "0.00") & "bar," & Format(RealTimeData(RealTime.EIP) * 0.145, "0.00") & "psi"
                             End If
                         End If
                     End If

@@ -225,9 +225,7 @@ Public Class Common
     ''' </summary>
     Public Shared Sub ShiftR(ByRef VH As Byte, ByRef VL As Byte)
         VL = VL \ 2
-        ' picHeight95 is 128 (&H80) and supplies the carry bit here, so the CRC depends on that
-        ' constant staying 128.
-        If (VH And &H1) = 1 Then VL = VL Or picHeight95
+        If (VH And &H1) = 1 Then VL = VL Or &H80
         VH = VH \ 2
     End Sub
 
